@@ -61,7 +61,7 @@ Public Class Form1
             Label1.Text = AxWindowsMediaPlayer2.currentMedia.duration
             ' Maximum is set before Value so the position fits the new range; a duration of 185.6
             ' gives a Maximum of 186.
-            TrackBar1.Maximum = Val(Label1.Text)
+            TrackBar1.Maximum = CDbl(Label1.Text)
             TrackBar1.Value = AxWindowsMediaPlayer2.Ctlcontrols.currentPosition
         Catch ex As Exception
 

@@ -22,10 +22,10 @@ Public Class Form1Tests
     ''' <summary>
     ''' Writes a silent 8 kHz, 8-bit mono WAV file of the given length and returns its path.
     ''' </summary>
-    Private Function MakeWav(name As String, seconds As Integer) As String
+    Private Function MakeWav(name As String, seconds As Double) As String
         Dim Path = IO.Path.Combine(Folder, name)
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Path))
-        Dim Size = 8000 * seconds
+        Dim Size = CInt(8000 * seconds)
         Using Writer As New IO.BinaryWriter(IO.File.Create(Path))
             Writer.Write("RIFF".ToCharArray())
             Writer.Write(36 + Size)
@@ -175,6 +175,19 @@ Public Class Form1Tests
         Assert.Equal("2", Form.Label1.Text)
         Assert.Equal(2, Form.TrackBar1.Maximum)
         Assert.Equal(1, Form.TrackBar1.Value)
+
+        ' A culture with a decimal comma still rounds 0.6 s up to a bar of 1 that the position reaches.
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            Choose(MakeWav("b.wav", 0.6))
+            Pump(800)
+            Assert.Equal("0,6", Form.Label1.Text)
+            Assert.Equal(1, Form.TrackBar1.Maximum)
+            Assert.Equal(1, Form.TrackBar1.Value)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
     End Sub
 
     <Fact>
