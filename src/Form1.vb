@@ -30,7 +30,7 @@ Public Class Form1
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         ' ListBox1 holds full paths, so the selected item can be played directly.
-        AxWindowsMediaPlayer2.URL = (ListBox1.SelectedItem)
+        AxWindowsMediaPlayer2.URL = ListBox1.SelectedItem
     End Sub
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
